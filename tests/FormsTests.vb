@@ -33,4 +33,31 @@ Public Class FormsTests
                 main.Close()
             End Sub)
     End Sub
+
+    ' DEVELOPERZY on Form1, POWRÓT on Form3.
+    Private Shared Sub ClickButton1(form As Form)
+        CType(form.Controls("Button1"), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub DeveloperzyOpensDevelopersWindowAndPowrotReturns()
+        RunProgram(
+            Sub(app)
+                Dim main = app.ApplicationContext.MainForm
+                ClickButton1(main)
+                Dim developers = Application.OpenForms.OfType(Of Form3)().Single()
+                Assert.True(developers.Visible)
+                Assert.False(main.Visible)
+                Assert.NotNull(developers.Icon)
+                Assert.NotNull(CType(developers.Controls("PictureBox1"), PictureBox).Image)
+                Assert.NotNull(CType(developers.Controls("PictureBox2"), PictureBox).Image)
+                ClickButton1(developers)
+                Assert.False(developers.Visible)
+                Assert.True(main.Visible)
+                ClickButton1(main)
+                Assert.Same(developers, Application.OpenForms.OfType(Of Form3)().Single())
+                Assert.True(developers.Visible)
+                main.Close()
+            End Sub)
+    End Sub
 End Class
